@@ -213,6 +213,8 @@ Public Class PersianMessageBox
                             Optional ByVal HelpFilePath As String = "") As DialogResult
 
         Dim f As New frmMessageBox()
+        ClickedButton = False
+        Esc = False
         Try
         Catch ex As Exception
         End Try
