@@ -68,7 +68,7 @@ Public Class PersianMessageBox
                 My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Question)
             Case Icon.Warning
                 f.PictureBox1.Image = My.Resources.Warning
-                My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Asterisk)
+                My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Exclamation)
         End Select
     End Sub
 
