@@ -28,6 +28,7 @@ Public Class PersianExceptionMessageBox
                             "Trace:" & vbCrLf & ex.StackTrace
         Appname = ApplicationName
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 End Class

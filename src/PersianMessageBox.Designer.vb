@@ -225,6 +225,7 @@ Public Class PersianMessageBox
         HelpBautton = DisplayHelpButton
         SendHelpFilePath = HelpFilePath
         f.ShowDialog()
+        f.Dispose()
         Return Result
 
     End Function

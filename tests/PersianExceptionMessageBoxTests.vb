@@ -1,6 +1,6 @@
 Public Class PersianExceptionMessageBoxTests
     Private Shared Function Report(ByVal ex As Exception) As String
-        Dim text As String = Nothing
+        Dim text As String = Nothing, shown As Form = Nothing
         Drive(Function()
                   PersianExceptionMessageBox.Show(ex, "خطا", "پشتیبانی", "support@example.com", "021-12345678", "برنامه")
                   Return True
@@ -14,7 +14,11 @@ Public Class PersianExceptionMessageBoxTests
                   ' No mail program opens mailto: here; the click must not end the program.
                   Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
               End Sub,
-              Sub(f) f.Close())
+              Sub(f)
+                  shown = f
+                  f.Close()
+              End Sub)
+        Assert.True(shown.IsDisposed)
         Return text
     End Function
 

@@ -3,13 +3,16 @@
 Public Class PersianMessageBoxTests
     <Fact>
     Public Sub AnswersTheClickedButtonAndShowsTheIcon()
+        Dim shown As Form = Nothing
         Dim answer = Drive(Function() PersianMessageBox.Show("ذخیره شود؟", "پرسش", PersianMessageBox.Buttons.YesNoCancel, PersianMessageBox.Icon.Question),
                            Sub(f)
+                               shown = f
                                Assert.Equal("پرسش", f.Text)
                                Assert.NotNull(Find(Of PictureBox)(f, "PictureBox1").Image)
                                Click(f, "btnYesNoCancel_No")
                            End Sub)
         Assert.Equal(DialogResult.No, answer)
+        Assert.True(shown.IsDisposed)
     End Sub
 
     <Fact>
