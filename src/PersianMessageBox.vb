@@ -23,7 +23,7 @@ Public Class PersianMessageBox
         Button3
     End Enum
 
-    Friend Shared Property HelpBautton() As Boolean
+    Friend Shared Property HelpButton() As Boolean
     Friend Shared Property SendHelpFilePath() As String
 
     Private Shared _ClickedButton As Boolean = False
@@ -222,7 +222,7 @@ Public Class PersianMessageBox
         f.Label1.Text = Text.Trim
         ShowButtons(Button, DisplayHelpButton, f, DefaultButton)
         ShowIcon(Icon, f)
-        HelpBautton = DisplayHelpButton
+        HelpButton = DisplayHelpButton
         SendHelpFilePath = HelpFilePath
         f.ShowDialog()
         f.Dispose()
